@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     '*** チェック・ボックスのチェック状態が変わった時に実行されるプロシージャ ***
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox5.CheckedChanged
 
         ' Switches the panels on every call. On the first call it also builds Ch_0, with one entry
         ' per question category, and LBc_03, with one entry per session, plus the matching

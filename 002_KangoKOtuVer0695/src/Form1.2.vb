@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' two papers. It also fills the arrays Ch_0 and LBc_03, which are built in step with those
     ''' lists.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox5.CheckedChanged
         ' 項目番号 , 何会用
         Dim cb_wk As CheckBox
         Dim Code_off1 As Long, Code_num As Long, No_wk As Long, sNo_wk As String

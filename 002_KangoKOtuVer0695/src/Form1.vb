@@ -27,6 +27,16 @@ Partial Public Class Form1
     Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
 
+    ' Ch_0 starts with one empty slot: CheckBox1_CheckedChanged fills the lists while UBound(Ch_0) is 0.
+    Friend Ch_0() As String = {""}
+    Friend LBc_03() As String
+    Dim Nendo, Nendo_Size As Long
+
+    ' Seconds since midnight.
+    Private Function c_sec() As Long
+        c_sec = CLng(DateAndTime.Timer)
+    End Function
+
     Private Sub c_Rnd_St(ByRef St() As String)
         Dim i, j As Long
         Dim xWord(UBound(St)) As String

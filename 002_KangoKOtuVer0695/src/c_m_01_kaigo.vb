@@ -1,5 +1,7 @@
 Module c_m_01_kaigo
-    Private ID_pr As String
+    Public ID_pr, ID_Name, ID_Ver, ID_Siki As String
+    Public Const KN_Otu_ID As String = "KN_Otu", KH_Hei_ID As String = "KH_Hei", KH_Otu_ID As String = "KH_Otu"
+    Public Const Ks_Hei_ID As String = "Ks_Hei", Ks_Otu_ID As String = "Ks_Otu"
     Public Siken_no As Long
     Public Siken_naiyo As String
     Public Siken_Kotae As String
