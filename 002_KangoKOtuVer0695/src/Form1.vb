@@ -27,7 +27,8 @@ Partial Public Class Form1
     Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
 
-    ' Ch_0 starts with one empty slot: CheckBox1_CheckedChanged fills the lists while UBound(Ch_0) is 0.
+    ' Ch_0 starts with one empty slot: CheckBox1_CheckedChanged fills the lists while UBound(Ch_0)
+    ' is 0.
     Friend Ch_0() As String = {""}
     Friend LBc_03() As String
     Dim Nendo, Nendo_Size As Long
