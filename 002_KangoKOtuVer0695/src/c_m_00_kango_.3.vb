@@ -513,8 +513,8 @@ Module c_m_00_kango_
         ElseIf mm = 1097038 Then
             St0 = "一般問題"
             If com <> 2 Then
-                ss(0) = "<! 1 $oNOr ->白内障"
-                ss(1) = "<! 2 $oFFOr ->ドライアイ"
+                ss(0) = "<! 1 $oFFOr ->白内障"
+                ss(1) = "<! 2 $oNOr ->ドライアイ"
                 ss(2) = "<! 3 $oFFOr ->ぶどう膜炎"
                 ss(3) = "<! 4 $oNOn ->アメーバ性角膜炎"
                 If com <> 3 Then
