@@ -516,7 +516,7 @@ Partial Module c_m_00_kango_
                 Kon_mon(2) = "<! 3 Off $zu ->" & "<IMG SRC=@$oi\098\098AM037_2.jpg@ align=@center@ > " & " "
                 Kon_mon(3) = "<! 4 On $zu ->" & "<IMG SRC=@$oi\098\098AM037_3.jpg@ align=@center@ > " & " "
                 If com <> 3 Then
-                    Siken_monn(0) = "<! $Da 98 $mon 37 $Kot 3 $am ->"
+                    Siken_monn(0) = "<! $Da 98 $mon 37 $Kot 4 $am ->"
                     Siken_monn(1) = "<! 0 ->呼吸パターンを模式図で示す。過呼吸はどれか。"
                     Siken_monn(2) = "<! 0 $zu ->" & "<IMG SRC=@$oi\098\098AM037_B.jpg@ align=@center@ > " & " "
                 End If
