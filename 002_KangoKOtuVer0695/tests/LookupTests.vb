@@ -59,6 +59,20 @@ Public Class LookupTests
     End Sub
 
     <Fact>
+    Public Sub C_03_kaigo_PageShowsItsOwnStemAndAKeyThatAgreesWithTheMarks()
+        Dim page = c_m_01_kaigo.c_03_kaigo(1, 1095088, "")
+        Assert.Contains("</style>" & vbCrLf & "　<! 0 ->肝硬変患者の腹水貯留に関連するのはどれか。", page)
+        Assert.DoesNotContain("統合失調症", page)
+
+        Assert.StartsWith("<! $Da 98 $mon 37 $Kot " & c_m_01_kaigo.c_03_kaigo(3, 1098037, "") & " $am ->",
+                          c_m_01_kaigo.c_03_kaigo(1, 1098037, ""))
+
+        ' The header of 1097038 reads "4or2": 4 is marked On and 2 is the alternative.
+        page = c_m_01_kaigo.c_03_kaigo(1, 1097038, "")
+        Assert.Contains("<li>　<! 1 $oFFOr ->白内障" & vbCrLf & "<li>　<! 2 $oNOr ->ドライアイ", page)
+    End Sub
+
+    <Fact>
     Public Sub C_03_kaigo_NumbersPictureChoicesAndPointsThemAtTheWorkingDirectory()
         Dim page = c_m_01_kaigo.c_03_kaigo(1, 1099019, "")
         Dim folder = System.IO.Directory.GetCurrentDirectory()
