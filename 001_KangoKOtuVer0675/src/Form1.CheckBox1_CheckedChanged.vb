@@ -10,11 +10,6 @@ Partial Public Class Form1
         Dim i As Long
         Dim LBTit As String
         Dim LBBefTit As String
-        Dim WorkStr(18) As String
-        Dim ChkBox As CheckBox = TryCast(sender, CheckBox)
-
-        Dim JF_Title(0) As Long
-        Dim JF_MonthSts(1) As Long
 
 
         ID_pr = KH_Otu_ID

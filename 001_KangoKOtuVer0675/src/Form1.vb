@@ -31,7 +31,7 @@ Partial Public Class Form1
 	''' then the key is stripped.
 	''' </summary>
 	Private Sub c_Rnd_St(ByRef St() As String) ' 文字列をランダムにシャッフル
-		Dim s_Num As Long, i_Num As Long, Max_Num As Long, Bf_W As String
+		Dim s_Num As Long, i_Num As Long, Max_Num As Long
 		Max_Num = UBound(St)
 		Dim Bf_St(Max_Num) As String
 		s_Num = c_sec Mod 10000
@@ -46,8 +46,7 @@ Partial Public Class Form1
 			' The key never contains ";", so the first ";" ends the key and any ";" inside an item
 			' is kept.
 			s_Num = InStr(Bf_St(i_Num), ";")
-			Bf_W = Mid(Bf_St(i_Num), s_Num + 1)
-			St(i_Num) = Bf_W
+			St(i_Num) = Mid(Bf_St(i_Num), s_Num + 1)
 		Next
 	End Sub
 End Class

@@ -10,15 +10,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox5.CheckedChanged
         ' 項目番号 , 何会用
-        Dim cb_wk As CheckBox
         Dim Code_off1 As Long, Code_num As Long, No_wk As Long, sNo_wk As String
         Dim sdedt As String, Edt_wk As String, Code_on As String
         Dim Edt_fo As String, Code_fo As String
-        Dim No_wk_s(18) As String
-        Dim Code_wk(0) As Long, Dau(1) As Long
-
-        cb_wk = TryCast(sender, CheckBox)
-
 
         ' These blocks run one after another and each overwrites the one before. Only the last
         ' block's values reach the branching below, so editing an earlier block changes nothing

@@ -41,7 +41,6 @@ Partial Public Class Form1
     Private Sub c_Rnd_St(ByRef St() As String)
         Dim i, j As Long
         Dim xWord(UBound(St)) As String
-        Dim xStr As String
 
         i = c_sec() Mod 10000
         i = Int(Rnd(i) * 1000)
@@ -57,8 +56,7 @@ Partial Public Class Form1
         For i = 0 To UBound(St)
             ' The key has no ";", so the first one found is the added separator.
             j = InStr(xWord(i), ";")
-            xStr = Mid(xWord(i), j + 1)
-            St(i) = xStr
+            St(i) = Mid(xWord(i), j + 1)
         Next i
 
     End Sub

@@ -11,10 +11,8 @@ Module c_m_01_kaigo
     ''' </summary>
     Function c_03_kaigo(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
         Dim jj As String
-        Dim forl As String = ""
         ' Stays "?" when no range matches, because the last branch exits without assigning.
         c_03_kaigo = "?"
-        forl = forl.PadLeft(10, "a"c)
         ' mm packs session, sitting and question: 1 is morning and 2 is afternoon, then three
         ' digits of sitting, then three of question, so 1097045 is the 97th sitting, morning,
         ' question 45.
