@@ -9,7 +9,6 @@ Partial Module c_m_00_kango_
     ''' </summary>
     Public Function c_096_kango_kokusi(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
         '   １画面を作る
-        Dim St_kaito As String
         ' ip is reused as the index of the clearing loop and of both printing loops, so it carries
         ' no value from one to the next.
         Dim ip As Long
@@ -27,8 +26,6 @@ Partial Module c_m_00_kango_
         '----------------------
 
         path_oi = System.IO.Directory.GetCurrentDirectory
-
-        St_kaito = "?"
 
         c_096_kango_kokusi = "?"
         Dim midashiX As String
