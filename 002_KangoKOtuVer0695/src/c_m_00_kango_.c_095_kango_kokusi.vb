@@ -16,12 +16,12 @@ Partial Module c_m_00_kango_
         ' The choices go in mon(0) to mon(3). The answer scan reads mon(0) to mon(4), and the page
         ' loops read mon(0) to mon(5). Tyu(0) holds the header tag and Tyu(1) onward the stem
         ' lines.
-        Dim mon(5), Tyu(9), address As String
+        Dim mon(5), Tyu(9), path_oi As String
 
         ' Read on every call. Every $oi in an image path is replaced by this directory, so figures
         ' resolve against the process working directory at the moment of the call, not a fixed
         ' path.
-        address = System.IO.Directory.GetCurrentDirectory()
+        path_oi = System.IO.Directory.GetCurrentDirectory()
         ' Fallback return value. It survives only when com = 2 and mm matches none of the
         ' branches.
         c_095_kango_kokusi = "?"
@@ -3197,7 +3197,7 @@ Partial Module c_m_00_kango_
                 ' Every $oi in the stem and choices becomes the directory read at the start. The
                 ' swap runs over the whole page, so question text must not contain $oi except as
                 ' this path mark.
-                moj = Replace(moj, "$oi", address)
+                moj = Replace(moj, "$oi", path_oi)
 
                 ' Runs over the whole page after the directory is inserted. Any @ in question text
                 ' or in the directory path also ends up as a double quote.

@@ -9,7 +9,7 @@ Module c_m_04_kaigo
     Public Function c_2010_kaigo_sien(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
         Dim Sbetu As String
         Dim i, n As Long
-        Dim fn As String
+        Dim path_oi As String
         ' Each array has six slots, 0 to 5. So(0) holds the header and So(1) the question. Sm(0)
         ' to Sm(4) hold the five choices, and Sn holds optional notes per choice.
         Dim Sm(5), So(5) As String
@@ -26,7 +26,7 @@ Module c_m_04_kaigo
         Next i
         ' This is captured on every call and is used only as the replacement for "$oi" tokens in
         ' the page.
-        fn = System.IO.Directory.GetCurrentDirectory()
+        path_oi = System.IO.Directory.GetCurrentDirectory()
         ' Values 110001 through 110060 select questions 1 to 60, and the last two digits match
         ' $mon in each header. Any other value falls through to the Else branch.
         If mm = 110001 Then
@@ -774,7 +774,7 @@ Module c_m_04_kaigo
             w_naiyou = w_naiyou & "<BR>　" & vbCrLf
             w_naiyou = w_naiyou & "</p></B></font></body></html>" & vbCrLf
             ' Every "$oi" token is replaced by the working directory captured at entry.
-            w_naiyou = Replace(w_naiyou, "$oi", fn)
+            w_naiyou = Replace(w_naiyou, "$oi", path_oi)
             ' This runs after the directory substitution, so every "@" in the page becomes a
             ' double quote, including any in the inserted path or in question text. It lets the
             ' markup above carry attribute quotes without doubling them inside VB strings.
